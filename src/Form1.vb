@@ -8,8 +8,9 @@ Public Class Form1
         Dim ln As ListViewItem
 
 
+        ListView1.Items.Clear() ' a new fill replaces the rows of the last one
+
         For x = 1 To 4
-            ' Each click appends four more rows without clearing old ones.
             ln = New ListViewItem
             ln.Text = x
             ListView1.Items.Add(ln)

@@ -41,8 +41,7 @@ Public Class Form1Tests
             Assert.Equal({"1,1,2,3,4", "2,2,4,6,8", "3,3,6,9,12", "4,4,8,12,16"}, Rows(form))
 
             Click(form, "btnFill")
-            Assert.Equal(8, Rows(form).Length)
-            Assert.Equal("3,3,6,9,12", Rows(form)(6))
+            Assert.Equal({"1,1,2,3,4", "2,2,4,6,8", "3,3,6,9,12", "4,4,8,12,16"}, Rows(form))
         End Using
     End Sub
 
