@@ -36,12 +36,13 @@ Public Class Form1Tests
     <Fact>
     Public Sub FillAddsTheRowsOneToFourWithTheirProducts()
         Using form As New Form1
+            Dim oneToFour = {"1,1,2,3,4", "2,2,4,6,8", "3,3,6,9,12", "4,4,8,12,16"}
             form.Show()
             Click(form, "btnFill")
-            Assert.Equal({"1,1,2,3,4", "2,2,4,6,8", "3,3,6,9,12", "4,4,8,12,16"}, Rows(form))
+            Assert.Equal(oneToFour, Rows(form))
 
             Click(form, "btnFill")
-            Assert.Equal({"1,1,2,3,4", "2,2,4,6,8", "3,3,6,9,12", "4,4,8,12,16"}, Rows(form))
+            Assert.Equal(oneToFour, Rows(form))
         End Using
     End Sub
 
